@@ -20,6 +20,11 @@ Public Class Form4Tests
         Return form
     End Function
 
+    ''' <summary>Stage fuel, alternate fuel, flight fuel, reserves, total fuel, useful load, payload.</summary>
+    Private Shared Function Figures(form As Form4) As String()
+        Return {form.TextBox9.Text, form.TextBox10.Text, form.TextBox18.Text, form.TextBox19.Text, form.TextBox20.Text, form.TextBox22.Text, form.TextBox21.Text}
+    End Function
+
     <Fact>
     Public Sub Load_ShowsKgsPlanInLbs()
         Using form = ShowPlan()
@@ -39,11 +44,11 @@ Public Class Form4Tests
     <Fact>
     Public Sub Load_ConvertsOnlyWhenUnitsDiffer()
         Using form = ShowPlan(unit:="Kgs", fuelunit:="Lbs", wind:=45)
-            Assert.Equal({"454", "68", "522", "284", "806", "9072", "4082"}, {form.TextBox9.Text, form.TextBox10.Text, form.TextBox18.Text, form.TextBox19.Text, form.TextBox20.Text, form.TextBox22.Text, form.TextBox21.Text})
+            Assert.Equal({"454", "68", "522", "284", "806", "9072", "4082"}, Figures(form))
             Assert.Equal({"Convert to Lbs", "Payload Kgs", "045 / 15"}, {form.Button1.Text, form.Label35.Text, form.TextBox6.Text})
         End Using
         Using form = ShowPlan(unit:="Kgs", fuelunit:="Kgs")
-            Assert.Equal({"1000", "150", "1150", "627", "1777", "20000", "9000"}, {form.TextBox9.Text, form.TextBox10.Text, form.TextBox18.Text, form.TextBox19.Text, form.TextBox20.Text, form.TextBox22.Text, form.TextBox21.Text})
+            Assert.Equal({"1000", "150", "1150", "627", "1777", "20000", "9000"}, Figures(form))
         End Using
     End Sub
 
@@ -66,11 +71,11 @@ Public Class Form4Tests
         Using form = ShowPlan(unit:="Lbs", fuelunit:="Lbs")
             form.Button1.PerformClick()
             Assert.Equal({"Convert to Lbs", "Payload Kgs"}, {form.Button1.Text, form.Label35.Text})
-            Assert.Equal({"454", "68", "522", "284", "806", "9072", "4082"}, {form.TextBox9.Text, form.TextBox10.Text, form.TextBox18.Text, form.TextBox19.Text, form.TextBox20.Text, form.TextBox22.Text, form.TextBox21.Text})
+            Assert.Equal({"454", "68", "522", "284", "806", "9072", "4082"}, Figures(form))
             ' Each press rounds, so 1000 Lbs comes back as Round(454 × 2.2046) = 1001.
             form.Button1.PerformClick()
             Assert.Equal({"Convert to Kgs", "Payload Lbs"}, {form.Button1.Text, form.Label35.Text})
-            Assert.Equal({"1001", "150", "1151", "626", "1777", "20000", "8999"}, {form.TextBox9.Text, form.TextBox10.Text, form.TextBox18.Text, form.TextBox19.Text, form.TextBox20.Text, form.TextBox22.Text, form.TextBox21.Text})
+            Assert.Equal({"1001", "150", "1151", "626", "1777", "20000", "8999"}, Figures(form))
         End Using
     End Sub
 
