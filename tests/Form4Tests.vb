@@ -31,11 +31,11 @@ Public Class Form4Tests
             Assert.Equal({"EGLL to LFPG", "EGLL", "LFPG", "EBBR", "B738", "Stages 1 to 4"}, {form.Label62.Text, form.Label46.Text, form.Label47.Text, form.Label48.Text, form.Label56.Text, form.Label1.Text})
             Assert.Equal({"N51 28.0 W000 27.0", "N49 00.6 E002 32.9", "N50 54.0 E004 29.0"}, {form.Label43.Text, form.Label44.Text, form.Label45.Text})
             Assert.Equal({"30", "2", "3", "50", "20", "10", "5", "7"}, {form.Label50.Text, form.Label68.Text, form.Label70.Text, form.Label51.Text, form.Label52.Text, form.Label53.Text, form.Label54.Text, form.Label55.Text})
-            ' Stage fuel Round(1000 × 2.2046) and alternate fuel Round(150 × 2.2046).
-            Assert.Equal({"450", "112", "005 / 15", "190", "00:35", "2205"}, {form.TextBox4.Text, form.TextBox5.Text, form.TextBox6.Text, form.TextBox7.Text, form.TextBox8.Text, form.TextBox9.Text})
-            Assert.Equal({"450", "065", "270 / 20", "140", "00:25", "331"}, {form.TextBox15.Text, form.TextBox14.Text, form.TextBox13.Text, form.TextBox12.Text, form.TextBox11.Text, form.TextBox10.Text})
-            ' Flight 2205 + 331, reserves Round(627 × 2.2046), total, useful load and payload.
-            Assert.Equal({"2536", "1382", "3918", "44092", "19841"}, {form.TextBox18.Text, form.TextBox19.Text, form.TextBox20.Text, form.TextBox22.Text, form.TextBox21.Text})
+            Assert.Equal({"450", "112", "005 / 15", "190", "00:35"}, {form.TextBox4.Text, form.TextBox5.Text, form.TextBox6.Text, form.TextBox7.Text, form.TextBox8.Text})
+            Assert.Equal({"450", "065", "270 / 20", "140", "00:25"}, {form.TextBox15.Text, form.TextBox14.Text, form.TextBox13.Text, form.TextBox12.Text, form.TextBox11.Text})
+            ' Round(1000 × 2.2046), Round(150 × 2.2046), flight 2205 + 331, reserves Round(627 × 2.2046),
+            ' total, useful load and payload.
+            Assert.Equal({"2205", "331", "2536", "1382", "3918", "44092", "19841"}, Figures(form))
             Assert.Equal({"Convert to Kgs", "Payload Lbs"}, {form.Button1.Text, form.Label35.Text})
             Assert.All(New Control() {form.TextBox10, form.TextBox13, form.TextBox15, form.Label2, form.Label33}, Sub(c) Assert.True(c.Visible))
         End Using
