@@ -346,10 +346,7 @@ Public Class Form4
     ''' units.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim font As New Font("ariel", 8, FontStyle.Regular)
-        Dim font16 As New Font("ariel", 14, FontStyle.Regular)
         Dim font14 As New Font("ariel", 12, FontStyle.Regular)
-        Dim font9 As New Font("aerial", 10, FontStyle.Regular)
         Dim lmargin As Integer = 50
         Dim rmargin As Integer = 30
         e.Graphics.DrawString(Title, font14, Brushes.Black, lmargin, rmargin)
@@ -499,10 +496,7 @@ Public Class Form4
         lmargin = 670
         e.Graphics.DrawRectangle(Pens.Black, lmargin, rmargin, 100, 30)
         e.Graphics.DrawString(Payloadsp, font14, Brushes.Black, lmargin + 2, rmargin + 2)
-        font.Dispose()
-        font16.Dispose()
         font14.Dispose()
-        font9.Dispose()
     End Sub
 
     ''' <summary>
