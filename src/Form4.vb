@@ -346,31 +346,31 @@ Public Class Form4
     ''' units.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim font14 As New Font("ariel", 12, FontStyle.Regular)
+        Dim font12 As New Font("ariel", 12, FontStyle.Regular)
         Dim lmargin As Integer = 50
         Dim rmargin As Integer = 30
-        e.Graphics.DrawString(Title, font14, Brushes.Black, lmargin, rmargin)
+        e.Graphics.DrawString(Title, font12, Brushes.Black, lmargin, rmargin)
         lmargin = 700
-        e.Graphics.DrawString(Aircraft, font14, Brushes.Black, lmargin, rmargin)
+        e.Graphics.DrawString(Aircraft, font12, Brushes.Black, lmargin, rmargin)
         rmargin = rmargin + 40
         lmargin = 50
-        e.Graphics.DrawString("From: " & From, font14, Brushes.Black, lmargin, rmargin)
+        e.Graphics.DrawString("From: " & From, font12, Brushes.Black, lmargin, rmargin)
         lmargin = lmargin + 245
-        e.Graphics.DrawString("To: " & Arrive, font14, Brushes.Black, lmargin, rmargin)
+        e.Graphics.DrawString("To: " & Arrive, font12, Brushes.Black, lmargin, rmargin)
         If Altsel = "Yes" Then
             lmargin = lmargin + 405
-            e.Graphics.DrawString("Alternate: " & Alternate, font14, Brushes.Black, lmargin, rmargin)
+            e.Graphics.DrawString("Alternate: " & Alternate, font12, Brushes.Black, lmargin, rmargin)
         End If
         lmargin = 1020
         ' The logo is taken from PictureBox1 even though that control is hidden on screen.
         e.Graphics.DrawImage(PictureBox1.Image, lmargin, rmargin - 30, 112, 30)
         rmargin = rmargin + 20
         lmargin = 97
-        e.Graphics.DrawString(Lat1s & " " & Long1s, font14, Brushes.Black, lmargin, rmargin)
+        e.Graphics.DrawString(Lat1s & " " & Long1s, font12, Brushes.Black, lmargin, rmargin)
         lmargin = lmargin + 226
-        e.Graphics.DrawString(Lat2s & " " & Long2s, font14, Brushes.Black, lmargin, rmargin)
+        e.Graphics.DrawString(Lat2s & " " & Long2s, font12, Brushes.Black, lmargin, rmargin)
         lmargin = lmargin + 453
-        If Altsel = "Yes" Then e.Graphics.DrawString(Lat3s & " " & Long3s, font14, Brushes.Black, lmargin, rmargin)
+        If Altsel = "Yes" Then e.Graphics.DrawString(Lat3s & " " & Long3s, font12, Brushes.Black, lmargin, rmargin)
         rmargin = rmargin + 20
         lmargin = 295
         rmargin = rmargin + 40
@@ -378,125 +378,125 @@ Public Class Form4
         ' The stage line pairs Approachfuelto, Interd, Tempod and RRfuel, matching Label50, 68, 70
         ' and 51 on screen. The alternate line pairs Approachfuela, InterFuel, Tempofuel and
         ' Addfuel, matching Label52 to 55.
-        e.Graphics.DrawString("Extra Fuel: " & Approachfuelto & "     Inter: " & Interd & "     Tempo: " & Tempod & "     Add: " & RRfuel, font14, Brushes.Black, lmargin, rmargin)
+        e.Graphics.DrawString("Extra Fuel: " & Approachfuelto & "     Inter: " & Interd & "     Tempo: " & Tempod & "     Add: " & RRfuel, font12, Brushes.Black, lmargin, rmargin)
         If Altsel = "Yes" Then
             lmargin = lmargin + 405
-            e.Graphics.DrawString("Extra Fuel: " & Approachfuela & "     Inter: " & InterFuel & "     Tempo: " & Tempofuel & "     Add: " & Addfuel, font14, Brushes.Black, lmargin, rmargin)
+            e.Graphics.DrawString("Extra Fuel: " & Approachfuela & "     Inter: " & InterFuel & "     Tempo: " & Tempofuel & "     Add: " & Addfuel, font12, Brushes.Black, lmargin, rmargin)
         End If
         rmargin = rmargin + 100
         lmargin = 50
         lmargin = lmargin + 100
         lmargin = lmargin + 100
-        e.Graphics.DrawString("TAS", font14, Brushes.Black, lmargin, rmargin)
+        e.Graphics.DrawString("TAS", font12, Brushes.Black, lmargin, rmargin)
         lmargin = lmargin + 70
-        e.Graphics.DrawString("Track", font14, Brushes.Black, lmargin, rmargin)
+        e.Graphics.DrawString("Track", font12, Brushes.Black, lmargin, rmargin)
         lmargin = lmargin + 70
-        e.Graphics.DrawString("Wind", font14, Brushes.Black, lmargin, rmargin)
+        e.Graphics.DrawString("Wind", font12, Brushes.Black, lmargin, rmargin)
         lmargin = lmargin + 100
-        e.Graphics.DrawString("Distance", font14, Brushes.Black, lmargin, rmargin)
+        e.Graphics.DrawString("Distance", font12, Brushes.Black, lmargin, rmargin)
         lmargin = lmargin + 100
-        e.Graphics.DrawString("Time", font14, Brushes.Black, lmargin, rmargin)
+        e.Graphics.DrawString("Time", font12, Brushes.Black, lmargin, rmargin)
         lmargin = lmargin + 80
         ' Fuel and load figures are printed in the current Unit, so the sheet follows the last
         ' Button1 toggle.
-        e.Graphics.DrawString("Fuel " & Unit, font14, Brushes.Black, lmargin, rmargin)
+        e.Graphics.DrawString("Fuel " & Unit, font12, Brushes.Black, lmargin, rmargin)
         lmargin = 50
         rmargin = rmargin + 20
         lmargin = lmargin + 70
-        e.Graphics.DrawString(Stagex, font14, Brushes.Black, lmargin + 2, rmargin + 2)
+        e.Graphics.DrawString(Stagex, font12, Brushes.Black, lmargin + 2, rmargin + 2)
         lmargin = lmargin + 130
         e.Graphics.DrawRectangle(Pens.Black, lmargin, rmargin, 70, 30)
-        e.Graphics.DrawString(TAS, font14, Brushes.Black, lmargin + 2, rmargin + 2)
+        e.Graphics.DrawString(TAS, font12, Brushes.Black, lmargin + 2, rmargin + 2)
         lmargin = lmargin + 70
         e.Graphics.DrawRectangle(Pens.Black, lmargin, rmargin, 70, 30)
-        e.Graphics.DrawString(Bearingm, font14, Brushes.Black, lmargin + 2, rmargin + 2)
+        e.Graphics.DrawString(Bearingm, font12, Brushes.Black, lmargin + 2, rmargin + 2)
         lmargin = lmargin + 70
         If Winddirectionp < 100 Then
             If Winddirectionp < 10 Then
                 e.Graphics.DrawRectangle(Pens.Black, lmargin, rmargin, 100, 30)
-                e.Graphics.DrawString("00" & Winddirectionp & " / " & Windspeed, font14, Brushes.Black, lmargin + 2, rmargin + 2)
+                e.Graphics.DrawString("00" & Winddirectionp & " / " & Windspeed, font12, Brushes.Black, lmargin + 2, rmargin + 2)
             Else
                 e.Graphics.DrawRectangle(Pens.Black, lmargin, rmargin, 100, 30)
-                e.Graphics.DrawString("0" & Winddirectionp & " / " & Windspeed, font14, Brushes.Black, lmargin + 2, rmargin + 2)
+                e.Graphics.DrawString("0" & Winddirectionp & " / " & Windspeed, font12, Brushes.Black, lmargin + 2, rmargin + 2)
             End If
         Else
             e.Graphics.DrawRectangle(Pens.Black, lmargin, rmargin, 100, 30)
-            e.Graphics.DrawString(Winddirectionp & " / " & Windspeed, font14, Brushes.Black, lmargin + 2, rmargin + 2)
+            e.Graphics.DrawString(Winddirectionp & " / " & Windspeed, font12, Brushes.Black, lmargin + 2, rmargin + 2)
         End If
         lmargin = lmargin + 100
         e.Graphics.DrawRectangle(Pens.Black, lmargin, rmargin, 100, 30)
-        e.Graphics.DrawString(Distance, font14, Brushes.Black, lmargin + 2, rmargin + 2)
+        e.Graphics.DrawString(Distance, font12, Brushes.Black, lmargin + 2, rmargin + 2)
         lmargin = lmargin + 100
         e.Graphics.DrawRectangle(Pens.Black, lmargin, rmargin, 80, 30)
-        e.Graphics.DrawString(Times, font14, Brushes.Black, lmargin + 2, rmargin + 2)
+        e.Graphics.DrawString(Times, font12, Brushes.Black, lmargin + 2, rmargin + 2)
         lmargin = lmargin + 80
         e.Graphics.DrawRectangle(Pens.Black, lmargin, rmargin, 100, 30)
-        e.Graphics.DrawString(Fuel, font14, Brushes.Black, lmargin + 2, rmargin + 2)
+        e.Graphics.DrawString(Fuel, font12, Brushes.Black, lmargin + 2, rmargin + 2)
         lmargin = 50
         rmargin = rmargin + 50
         If Altsel = "Yes" Then
             lmargin = lmargin + 70
-            e.Graphics.DrawString("Alternate", font14, Brushes.Black, lmargin + 2, rmargin + 2)
+            e.Graphics.DrawString("Alternate", font12, Brushes.Black, lmargin + 2, rmargin + 2)
             lmargin = lmargin + 130
             e.Graphics.DrawRectangle(Pens.Black, lmargin, rmargin, 70, 30)
-            e.Graphics.DrawString(TAS, font14, Brushes.Black, lmargin + 2, rmargin + 2)
+            e.Graphics.DrawString(TAS, font12, Brushes.Black, lmargin + 2, rmargin + 2)
             lmargin = lmargin + 70
             e.Graphics.DrawRectangle(Pens.Black, lmargin, rmargin, 70, 30)
-            e.Graphics.DrawString(Bearingam, font14, Brushes.Black, lmargin + 2, rmargin + 2)
+            e.Graphics.DrawString(Bearingam, font12, Brushes.Black, lmargin + 2, rmargin + 2)
             lmargin = lmargin + 70
             If Winddirectiona < 100 Then
                 If Winddirectiona < 10 Then
                     e.Graphics.DrawRectangle(Pens.Black, lmargin, rmargin, 100, 30)
-                    e.Graphics.DrawString("00" & Winddirectiona & " / " & Windspeeda, font14, Brushes.Black, lmargin + 2, rmargin + 2)
+                    e.Graphics.DrawString("00" & Winddirectiona & " / " & Windspeeda, font12, Brushes.Black, lmargin + 2, rmargin + 2)
                 Else
                     e.Graphics.DrawRectangle(Pens.Black, lmargin, rmargin, 100, 30)
-                    e.Graphics.DrawString("0" & Winddirectiona & " / " & Windspeeda, font14, Brushes.Black, lmargin + 2, rmargin + 2)
+                    e.Graphics.DrawString("0" & Winddirectiona & " / " & Windspeeda, font12, Brushes.Black, lmargin + 2, rmargin + 2)
                 End If
             Else
                 e.Graphics.DrawRectangle(Pens.Black, lmargin, rmargin, 100, 30)
-                e.Graphics.DrawString(Winddirectiona & " / " & Windspeeda, font14, Brushes.Black, lmargin + 2, rmargin + 2)
+                e.Graphics.DrawString(Winddirectiona & " / " & Windspeeda, font12, Brushes.Black, lmargin + 2, rmargin + 2)
             End If
             lmargin = lmargin + 100
             e.Graphics.DrawRectangle(Pens.Black, lmargin, rmargin, 100, 30)
-            e.Graphics.DrawString(Distancea, font14, Brushes.Black, lmargin + 2, rmargin + 2)
+            e.Graphics.DrawString(Distancea, font12, Brushes.Black, lmargin + 2, rmargin + 2)
             lmargin = lmargin + 100
             e.Graphics.DrawRectangle(Pens.Black, lmargin, rmargin, 80, 30)
-            e.Graphics.DrawString(Timeas, font14, Brushes.Black, lmargin + 2, rmargin + 2)
+            e.Graphics.DrawString(Timeas, font12, Brushes.Black, lmargin + 2, rmargin + 2)
             lmargin = lmargin + 80
             e.Graphics.DrawRectangle(Pens.Black, lmargin, rmargin, 100, 30)
-            e.Graphics.DrawString(Fuela, font14, Brushes.Black, lmargin + 2, rmargin + 2)
+            e.Graphics.DrawString(Fuela, font12, Brushes.Black, lmargin + 2, rmargin + 2)
         End If
         lmargin = 450
         rmargin = rmargin + 50
-        e.Graphics.DrawString("Flight Fuel", font14, Brushes.Black, lmargin, rmargin)
+        e.Graphics.DrawString("Flight Fuel", font12, Brushes.Black, lmargin, rmargin)
         lmargin = 670
         e.Graphics.DrawRectangle(Pens.Black, lmargin, rmargin, 100, 30)
-        e.Graphics.DrawString(Fuel + Fuela, font14, Brushes.Black, lmargin + 2, rmargin + 2)
+        e.Graphics.DrawString(Fuel + Fuela, font12, Brushes.Black, lmargin + 2, rmargin + 2)
         rmargin = rmargin + 50
         lmargin = 350
-        e.Graphics.DrawString("Reserves + Hold / Extra/Add Fuel", font14, Brushes.Black, lmargin, rmargin)
+        e.Graphics.DrawString("Reserves + Hold / Extra/Add Fuel", font12, Brushes.Black, lmargin, rmargin)
         lmargin = 670
         e.Graphics.DrawRectangle(Pens.Black, lmargin, rmargin, 100, 30)
-        e.Graphics.DrawString(Reserves, font14, Brushes.Black, lmargin + 2, rmargin + 2)
+        e.Graphics.DrawString(Reserves, font12, Brushes.Black, lmargin + 2, rmargin + 2)
         rmargin = rmargin + 50
         lmargin = 450
-        e.Graphics.DrawString("Total Fuel", font14, Brushes.Black, lmargin, rmargin)
+        e.Graphics.DrawString("Total Fuel", font12, Brushes.Black, lmargin, rmargin)
         lmargin = 670
         e.Graphics.DrawRectangle(Pens.Black, lmargin, rmargin, 100, 30)
-        e.Graphics.DrawString(Fuel + Fuela + Reserves, font14, Brushes.Black, lmargin + 2, rmargin + 2)
+        e.Graphics.DrawString(Fuel + Fuela + Reserves, font12, Brushes.Black, lmargin + 2, rmargin + 2)
         rmargin = rmargin + 50
         lmargin = 450
-        e.Graphics.DrawString("    Useful Load", font14, Brushes.Black, lmargin, rmargin)
+        e.Graphics.DrawString("    Useful Load", font12, Brushes.Black, lmargin, rmargin)
         lmargin = 670
         e.Graphics.DrawRectangle(Pens.Black, lmargin, rmargin, 100, 30)
-        e.Graphics.DrawString(Disp, font14, Brushes.Black, lmargin + 2, rmargin + 2)
+        e.Graphics.DrawString(Disp, font12, Brushes.Black, lmargin + 2, rmargin + 2)
         rmargin = rmargin + 50
         lmargin = 450
-        e.Graphics.DrawString("Payload " & Unit, font14, Brushes.Black, lmargin, rmargin)
+        e.Graphics.DrawString("Payload " & Unit, font12, Brushes.Black, lmargin, rmargin)
         lmargin = 670
         e.Graphics.DrawRectangle(Pens.Black, lmargin, rmargin, 100, 30)
-        e.Graphics.DrawString(Payloadsp, font14, Brushes.Black, lmargin + 2, rmargin + 2)
-        font14.Dispose()
+        e.Graphics.DrawString(Payloadsp, font12, Brushes.Black, lmargin + 2, rmargin + 2)
+        font12.Dispose()
     End Sub
 
     ''' <summary>
